@@ -55,8 +55,9 @@ Public Class UserTimedList
             list_done(max_list_index) = True
         Next
 
-        ' The sorted array replaces the shared one; the timer and the display rely on this order.
-        formMain.user_timed_data = list_lines
+        ' The sorted lines are copied into the shared array, which keeps its timed_max + 1 slots;
+        ' the timer and the display rely on this order.
+        Array.Copy(list_lines, formMain.user_timed_data, list_lines.Length)
 
         Display_Data()
 

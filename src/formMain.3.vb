@@ -379,9 +379,9 @@ Partial Public Class formMain
         'Check to see if , was given and if so convert to .
         set_freq = set_freq.Replace(",", ".")
 
-        If reset_frequency = False Then
-            ' The lower limit is checked only outside reset mode. A rejected or empty entry falls
-            ' back to cur_freq.
+        If set_freq <> "" Then
+            ' The lower limit is checked for every frequency given, typed or stepped. A rejected
+            ' or empty entry falls back to cur_freq.
             If Val(set_freq) < 30 Then
                 Error_Message.txtError_Message.Text = "Frequency below " & min_freq & " kHz"
                 Error_Message.ShowDialog()
@@ -822,6 +822,15 @@ Partial Public Class formMain
 
     End Sub
 
+    Private Sub cbBand_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cbBand.KeyDown
+
+        ' A wavelength typed in the box selects no item, so the Enter key tunes it.
+        If e.KeyCode = Keys.Enter Then
+            Call cbBand_SelectedIndexChanged(sender, e)
+        End If
+
+    End Sub
+
     Private Sub butMemPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butMemPlus.Click
 
         ' With the box empty, stepping starts from cur_mem, and 60 wraps to 1.
@@ -830,9 +839,6 @@ Partial Public Class formMain
                 txtMemory.Text = 1
             Else
                 txtMemory.Text = Val(cur_mem) + 1
-            End If
-            If Val(txtMemory.Text) = 60 Then
-                txtMemory.Text = 1
             End If
         Else
             If Val(txtMemory.Text) = 60 Then
@@ -870,9 +876,6 @@ Partial Public Class formMain
                 txtMemory.Text = mem_max
             Else
                 txtMemory.Text = Val(cur_mem) - 1
-            End If
-            If Val(txtMemory.Text) = 1 Then
-                txtMemory.Text = mem_max
             End If
         Else
             If Val(txtMemory.Text) = 1 Then

@@ -477,6 +477,7 @@ Partial Public Class formMain
         set_freq = freq
         set_mode = mode
         butFreqSet.PerformClick()
+        ModeSet(set_mode)
         Me.Cursor = Cursors.Default
 
         WriteLog("<= HF150_Memory_Load()")

@@ -598,8 +598,8 @@ Partial Public Class formMain
             Exit Sub
         End If
 
-        ' this_mode is accepted when it occurs anywhere inside valid_modes.
-        If InStr(valid_modes, this_mode) = 0 Then
+        ' this_mode is accepted only as one whole token of valid_modes.
+        If InStr(" " & valid_modes & " ", " " & this_mode & " ") = 0 Then
 
             Error_Message.txtError_Message.Text = user_error & "mode is invalid - " & data
 

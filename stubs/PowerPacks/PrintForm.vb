@@ -41,12 +41,14 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Property
 
         ''' <summary>
-        ''' Draws the whole window into an image and prints it on one page, scaled down to the
-        ''' margins when it is larger. Both options print the whole window.
+        ''' Copies the whole window from the screen into an image and prints it on one page, scaled
+        ''' down to the margins when it is larger. Both options print the whole window.
         ''' </summary>
         Public Sub Print(ByVal printForm As Form, ByVal printFormOption As PrintOption)
             Using image As New Bitmap(printForm.Width, printForm.Height)
-                printForm.DrawToBitmap(image, New Rectangle(Point.Empty, image.Size))
+                Using g As Graphics = Graphics.FromImage(image)
+                    g.CopyFromScreen(printForm.Location, Point.Empty, image.Size)
+                End Using
                 Using document As New PrintDocument()
                     document.DocumentName = DocumentName
                     document.PrinterSettings = PrinterSettings

@@ -11,30 +11,51 @@ Imports HF150.My
 Public Module App
 
     Private program As Thread
+    ' Made on the program's thread before it starts, so what is invoked on it runs there.
+    Private marshal As Control
+
+    Public Const Ini7100 As String = "ini_freq=07100.000" & vbCrLf & "ini_mode=LSB" & vbCrLf
+    Public Const Mem78 As String = "mem=07,07100.000,LSB,00:00,00:00,forty metres" & vbCrLf & "mem=08,05975.000,AMW,19:00,20:00,news" & vbCrLf
 
     ''' <summary>
-    ''' Writes the program's files (Nothing deletes one), starts it, answers the TEST MODE dialog
-    ''' and waits until the receiver has been set up.
+    ''' Writes the program's files (Nothing deletes one; an ini of Nothing keeps them all), starts
+    ''' it, answers its dialogs up to TEST MODE and waits until the receiver has been set up.
+    ''' Returns what the dialogs before TEST MODE said.
     ''' </summary>
-    Public Sub Start(ByVal ini As String, Optional ByVal mem As String = Nothing, Optional ByVal note As String = Nothing)
+    Public Function Start(ByVal ini As String, Optional ByVal mem As String = Nothing, Optional ByVal note As String = Nothing) As List(Of String)
         StopApp()
-        WriteFile("hf150-ini.ini", "ini_log_flag=True" & vbCrLf & ini)
-        WriteFile("hf150-mem.ini", mem)
-        WriteFile("hf150-note.ini", note)
+        If ini IsNot Nothing Then
+            WriteFile("hf150-ini.ini", "ini_log_flag=True" & vbCrLf & ini)
+            WriteFile("hf150-mem.ini", mem)
+            WriteFile("hf150-note.ini", note)
+        End If
         WriteFile("hf150-runlog.log", Nothing)
-        program = New Thread(Sub() MyApplication.Main(New String() {}))
+        marshal = Nothing
+        program = New Thread(Sub()
+                                 Dim here As New Control()
+                                 here.CreateControl()
+                                 marshal = here
+                                 MyApplication.Main(New String() {})
+                             End Sub)
         program.SetApartmentState(ApartmentState.STA)
         program.Start()
-        Assert.Equal("No COM ports available on system! - TEST MODE ENTERED", Answer())
-        WaitFor(Function() MainForm.Cursor Is Cursors.Arrow)
-    End Sub
+        WaitFor(Function() marshal IsNot Nothing)
+        Dim said As New List(Of String)
+        Do
+            said.Add(Answer())
+        Loop Until said.Last() = "No COM ports available on system! - TEST MODE ENTERED"
+        WaitFor(Function() Log().Contains("<= InitialiseReceiver()"))
+        UI(Function(f) f.cur_freq)
+        said.RemoveAt(said.Count - 1)
+        Return said
+    End Function
 
     ''' <summary>
     ''' Closes the main form as a user would, and waits for the program to end.
     ''' </summary>
     Public Sub StopApp()
         If program Is Nothing Then Return
-        If program.IsAlive Then Post(Sub() MyProject.Forms.formMain.Close())
+        If program.IsAlive Then Post(Sub(f) f.Close())
         Assert.True(program.Join(30000), "the program did not end")
         program = Nothing
     End Sub
@@ -47,29 +68,30 @@ Public Module App
         End If
     End Sub
 
-    Private ReadOnly Property MainForm As HF150.formMain
-        Get
-            Return Application.OpenForms.OfType(Of HF150.formMain)().First()
-        End Get
-    End Property
-
     ''' <summary>
     ''' Runs f on the program's thread and returns its result.
     ''' </summary>
     Public Function UI(Of T)(ByVal f As Func(Of HF150.formMain, T)) As T
-        Return CType(MainForm.Invoke(Function() f(MyProject.Forms.formMain)), T)
+        Return CType(marshal.Invoke(Function() f(MyProject.Forms.formMain)), T)
     End Function
 
     Public Sub UI(ByVal a As Action(Of HF150.formMain))
-        MainForm.Invoke(Sub() a(MyProject.Forms.formMain))
+        marshal.Invoke(Sub() a(MyProject.Forms.formMain))
     End Sub
 
     ''' <summary>
     ''' Starts a on the program's thread without waiting, for a step that shows a modal dialog or
     ''' runs a scan.
     ''' </summary>
-    Public Sub Post(ByVal a As Action)
-        MainForm.BeginInvoke(a)
+    Public Sub Post(ByVal a As Action(Of HF150.formMain))
+        marshal.BeginInvoke(Sub() a(MyProject.Forms.formMain))
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's event as the user's key or mouse would, through its On method.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
     Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
@@ -81,8 +103,8 @@ Public Module App
     End Sub
 
     ''' <summary>
-    ''' Waits for the program's modal dialog (Error_Message, Memory_Confirm or a file dialog),
-    ''' answers it and returns what it said. A file dialog gets fileName typed in.
+    ''' Waits for the program's modal dialog, answers it (OK or Cancel) and returns what its text
+    ''' boxes and labels said. A file dialog gets fileName typed in and Open.
     ''' </summary>
     Public Function Answer(Optional ByVal ok As Boolean = True, Optional ByVal fileName As String = Nothing) As String
         Dim dialog As Form = Nothing
@@ -90,20 +112,18 @@ Public Module App
                     dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
                     Return dialog IsNot Nothing
                 End Function)
-        Return CStr(dialog.Invoke(
+        Dim said As String = CStr(marshal.Invoke(
             Function()
-                Dim said As String = ""
-                If TypeOf dialog Is HF150.Error_Message Then
-                    said = CType(dialog, HF150.Error_Message).txtError_Message.Text
-                ElseIf TypeOf dialog Is HF150.Memory_Confirm Then
-                    said = CType(dialog, HF150.Memory_Confirm).txtMsg2.Text
-                Else
-                    Controls(dialog).OfType(Of ComboBox)().First().Text = fileName
+                Dim text As String = String.Join(vbLf, Controls(dialog).Where(Function(c) TypeOf c Is TextBox Or TypeOf c Is Label).Select(Function(c) c.Text))
+                If fileName IsNot Nothing Then
+                    Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.Text = "*.txt").Text = fileName
                 End If
                 Dim button As String = If(ok, "OK|Open", "Cancel")
                 Controls(dialog).OfType(Of Button)().First(Function(b) Regex.IsMatch(b.Text.Replace("&", ""), "^(" & button & ")$")).PerformClick()
-                Return said
+                Return text
             End Function))
+        WaitFor(Function() Not dialog.Visible)
+        Return said
     End Function
 
     Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
@@ -114,7 +134,14 @@ Public Module App
     ''' The commands sent to the receiver since the start, as the run log shows them.
     ''' </summary>
     Public Function Sent() As List(Of String)
-        Return Regex.Matches(File.ReadAllText("hf150-runlog.log"), "=> SendSerialData\(([^\r\n]*)").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
+        Return Regex.Matches(Log(), "=> SendSerialData\(([^\r\n]*)").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
+    End Function
+
+    Private Function Log() As String
+        If Not File.Exists("hf150-runlog.log") Then Return ""
+        Using reader As New StreamReader(New FileStream("hf150-runlog.log", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd()
+        End Using
     End Function
 
 End Module
