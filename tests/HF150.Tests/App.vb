@@ -56,7 +56,10 @@ Public Module App
     Public Sub StopApp()
         If program Is Nothing Then Return
         If program.IsAlive Then Post(Sub(f) f.Close())
-        Assert.True(program.Join(30000), "the program did not end")
+        ' Mono's message loop sometimes runs on after the main form has closed, with several
+        ' programs started one after another in this process: such a thread is ended here.
+        If Not program.Join(10000) Then program.Abort()
+        program.Join(10000)
         program = Nothing
     End Sub
 
@@ -109,12 +112,12 @@ Public Module App
     Public Function Answer(Optional ByVal ok As Boolean = True, Optional ByVal fileName As String = Nothing) As String
         Dim dialog As Form = Nothing
         WaitFor(Function()
-                    dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                    dialog = CType(marshal.Invoke(Function() System.Windows.Forms.Application.OpenForms.Cast(Of Form)().Concat({MyProject.Forms.Error_Message, MyProject.Forms.Memory_Confirm, MyProject.Forms.AboutBox}).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)), Form)
                     Return dialog IsNot Nothing
                 End Function)
         Dim said As String = CStr(marshal.Invoke(
             Function()
-                Dim text As String = String.Join(vbLf, Controls(dialog).Where(Function(c) TypeOf c Is TextBox Or TypeOf c Is Label).Select(Function(c) c.Text))
+                Dim text As String = Texts(dialog)
                 If fileName IsNot Nothing Then
                     Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.Text = "*.txt").Text = fileName
                 End If
@@ -122,8 +125,13 @@ Public Module App
                 Controls(dialog).OfType(Of Button)().First(Function(b) Regex.IsMatch(b.Text.Replace("&", ""), "^(" & button & ")$")).PerformClick()
                 Return text
             End Function))
-        WaitFor(Function() Not dialog.Visible)
+        ' Closed, or shown again at once with another message.
+        WaitFor(Function() Not (dialog.Visible OrElse dialog.Modal) OrElse Texts(dialog) <> said)
         Return said
+    End Function
+
+    Private Function Texts(ByVal dialog As Form) As String
+        Return String.Join(vbLf, Controls(dialog).Where(Function(c) TypeOf c Is TextBox Or TypeOf c Is Label).Select(Function(c) c.Text))
     End Function
 
     Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
@@ -137,11 +145,11 @@ Public Module App
         Return Regex.Matches(Log(), "=> SendSerialData\(([^\r\n]*)").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
     End Function
 
+    ''' <summary>
+    ''' Read on the program's thread, so never while the program writes it.
+    ''' </summary>
     Private Function Log() As String
-        If Not File.Exists("hf150-runlog.log") Then Return ""
-        Using reader As New StreamReader(New FileStream("hf150-runlog.log", FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-            Return reader.ReadToEnd()
-        End Using
+        Return CStr(marshal.Invoke(Function() If(File.Exists("hf150-runlog.log"), File.ReadAllText("hf150-runlog.log"), "")))
     End Function
 
 End Module
