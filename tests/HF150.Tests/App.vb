@@ -153,3 +153,15 @@ Public Module App
     End Function
 
 End Module
+
+''' <summary>
+''' Each test's program is closed when the test ends.
+''' </summary>
+Public MustInherit Class ProgramTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopApp()
+    End Sub
+
+End Class

@@ -1,6 +1,7 @@
 Imports HF150.My
 
 Public Class FrequencyTests
+    Inherits ProgramTest
 
     <Fact>
     Public Sub Keypad_SetTunesAndShowsKHzMHzBandAndBar()

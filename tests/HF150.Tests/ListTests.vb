@@ -1,6 +1,7 @@
 Imports HF150.My
 
 Public Class ListTests
+    Inherits ProgramTest
 
     Private Const Tuning As String = "! #HF150# my list" & vbCrLf & "05975.000,AMW,19:00,20:00,news" & vbCrLf & "09410.000,AMN,00:00,00:00,bbc" & vbCrLf
 

@@ -1,6 +1,7 @@
 Imports HF150.My
 
 Public Class MemoryTests
+    Inherits ProgramTest
 
     <Fact>
     Public Sub LocalStore_NeedsValidTimes_CancelKeepsTheMemory_OKStoresIt()

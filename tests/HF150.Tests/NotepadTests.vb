@@ -1,4 +1,5 @@
 Public Class NotepadTests
+    Inherits ProgramTest
 
     <Fact>
     Public Sub Notepad_StampClearRestoreTopBottomAndSize()

@@ -1,6 +1,7 @@
 Imports HF150.My
 
 Public Class ScanTests
+    Inherits ProgramTest
 
     Private Function Count(ByVal command As String) As Integer
         Return Sent().Where(Function(c) c = command).Count()

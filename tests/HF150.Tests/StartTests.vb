@@ -1,6 +1,7 @@
 Imports HF150.My
 
 Public Class StartTests
+    Inherits ProgramTest
 
     <Fact>
     Public Sub Start_ReadsItsFilesAndTunesTheReceiver()
