@@ -84,7 +84,9 @@ Public Class UserTimedList
         Dim rec_i As Integer
         Dim frequency, mode As String
 
-        time_now = CStr(My.Computer.Clock.GmtTime)
+        ' Written in the invariant culture, so the 24-hour HH:mm stands at columns 12 and 15 under
+        ' any system culture.
+        time_now = My.Computer.Clock.GmtTime.ToString("MM/dd/yyyy HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
         ' Minutes since midnight UTC, e.g. 13:05 gives 785.
         time_now_val = CInt(Val(Mid(time_now, 12, 2))) * 60 + CInt(Val(Mid(time_now, 15, 2)))
 

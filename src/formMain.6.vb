@@ -682,12 +682,12 @@ Partial Public Class formMain
             UserTuningList.TopMost = True
         Else
 
-            OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+            OpenFileDialog1.InitialDirectory = System.IO.Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath)
             OpenFileDialog1.FileName = "*.txt"
             If OpenFileDialog1.ShowDialog() = DialogResult.OK And Not IsNothing(OpenFileDialog1.FileName) Then
+                ' The full path is kept in user_tuning_file, so a file in any folder is read from
+                ' where it was chosen.
                 file_data = OpenFileDialog1.FileName
-                ' Only the file name without its folder is kept in user_tuning_file.
-                file_data = OpenFileDialog1.SafeFileName
 
                 user_tuning_file = file_data
 

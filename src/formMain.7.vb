@@ -91,17 +91,15 @@ Partial Public Class formMain
             UserTimedList.TopMost = True
         Else
             ' Set file dialog defaults
-            OpenFileDialog1.InitialDirectory = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+            OpenFileDialog1.InitialDirectory = Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase).LocalPath)
             OpenFileDialog1.FileName = "*.txt"
 
             Dim dialog_result As System.Windows.Forms.DialogResult = OpenFileDialog1.ShowDialog() ' Open the file select dialog box
 
             If dialog_result = System.Windows.Forms.DialogResult.OK AndAlso Not IsNothing(OpenFileDialog1.FileName) Then
                 Dim fpath As String
+                ' The full path is kept, so a file in any folder is read from where it was chosen.
                 fpath = OpenFileDialog1.FileName
-                ' This overwrites the full path with the bare file name, so user_timed_file holds
-                ' no folder.
-                fpath = OpenFileDialog1.SafeFileName
                 user_timed_file = fpath
                 Read_User_Tuning_Data("timed")
                 UserTimedList.Show()
@@ -181,7 +179,10 @@ Partial Public Class formMain
                     txtPort.Text = cur_port
                     cbPortSelect.Text = cur_port
                     ComLight.FillColor = Color.Green
+                    ' WriteLog empties log_data, so the list built so far is put back after it.
+                    Dim detected_ports As String = log_data
                     WriteLog("Port " & PortName & " still valid")
+                    log_data = detected_ports
                 End If
                 log_data = log_data & PortName & " "
             End If
@@ -226,7 +227,9 @@ Partial Public Class formMain
             Dim loop_time As Integer
 
             current_tick = My.Computer.Clock.TickCount
-            loop_time = current_tick - last_tick
+            ' Subtracted as Long and kept to 31 bits, so the interval stays right, and nothing
+            ' overflows, when the tick count wraps from Integer.MaxValue to Integer.MinValue.
+            loop_time = CInt((CLng(current_tick) - last_tick) And Integer.MaxValue)
             curr_time = My.Computer.Clock.LocalTime & " (GMT:" & My.Computer.Clock.GmtTime & ") " & current_tick & " " & loop_time
             data = curr_time & " -> " & data & vbNewLine
             ' Appends to log_file, creating the file if it does not exist.

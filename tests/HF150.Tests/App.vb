@@ -20,9 +20,10 @@ Public Module App
     ''' <summary>
     ''' Writes the program's files (Nothing deletes one; an ini of Nothing keeps them all), starts
     ''' it, answers its dialogs up to TEST MODE and waits until the receiver has been set up.
-    ''' Returns what the dialogs before TEST MODE said.
+    ''' Returns what the dialogs before TEST MODE said. A culture given is the program's system
+    ''' culture.
     ''' </summary>
-    Public Function Start(ByVal ini As String, Optional ByVal mem As String = Nothing, Optional ByVal note As String = Nothing) As List(Of String)
+    Public Function Start(ByVal ini As String, Optional ByVal mem As String = Nothing, Optional ByVal note As String = Nothing, Optional ByVal culture As Globalization.CultureInfo = Nothing) As List(Of String)
         StopApp()
         If ini IsNot Nothing Then
             WriteFile("hf150-ini.ini", "ini_log_flag=True" & vbCrLf & ini)
@@ -35,6 +36,7 @@ Public Module App
                                  Dim here As New Control()
                                  here.CreateControl()
                                  marshal = here
+                                 If culture IsNot Nothing Then Thread.CurrentThread.CurrentCulture = culture
                                  MyApplication.Main(New String() {})
                              End Sub)
         program.SetApartmentState(ApartmentState.STA)
