@@ -16,15 +16,15 @@ Partial Public Class formMain
 
         current = Val(frequency)
         Select Case True
-            Case current >= min_freq And current < timed_max
-                max = timed_max
+            Case current >= min_freq And current < 100
+                max = 100
                 min = min_freq
                 lblFreqBar1.Text = "30kHz"
                 lblFreqBar2.Text = "100kHz"
 
-            Case current >= timed_max And current < 1000
+            Case current >= 100 And current < 1000
                 max = 1000
-                min = timed_max
+                min = 100
                 lblFreqBar1.Text = "100kHz"
                 lblFreqBar2.Text = "1MHz"
 
@@ -53,10 +53,10 @@ Partial Public Class formMain
                 lblFreqBar2.Text = "30MHz"
 
         End Select
-        ' Integer division scales the position within the band to 0..timed_max. For example, 7000
-        ' in the 5000-10000 band gives timed_max*2000\5000, two fifths of full scale. Above 30000
+        ' Integer division scales the position within the band to 0..100. For example, 7000 in the
+        ' 5000-10000 band gives 100*2000\5000 = 40, two fifths of full scale. Above 30000
         ' the 10000-1000000000 range leaves the result near zero.
-        percent = timed_max * (current - min) \ (max - min)
+        percent = 100 * (current - min) \ (max - min)
         FrequencyBar.Value = percent
         ' A zero result is raised to 1, so the bar never shows empty for an in-range frequency.
         If FrequencyBar.Value < 1 Then FrequencyBar.Value = 1
@@ -93,8 +93,7 @@ Partial Public Class formMain
 
 #Region " Notepad Page"
     ''' <summary>
-    ''' Unknown mode strings select nothing. An empty string falls back to AMW, the same button as
-    ''' def_mode_start.
+    ''' Unknown mode strings select nothing. An empty string falls back to AMW.
     ''' </summary>
     Public Sub ModeSet(ByVal setmode As String)
         WriteLog("=> ModeSet(" & setmode & ")")
@@ -105,7 +104,7 @@ Partial Public Class formMain
                 rbUSB.PerformClick()
             Case "AMN"
                 rbAMN.PerformClick()
-            Case def_mode_start
+            Case "AMW"
                 rbAMW.PerformClick()
             Case "ASD"
                 rbASD.PerformClick()
@@ -428,10 +427,10 @@ Partial Public Class formMain
     End Sub
     Private Sub Scan_Delay(ByVal time As Integer)
 
-        ' Sleeps in slices of timed_max ms with DoEvents between them to keep the form responsive.
-        ' The total rounds up to a whole number of slices, and a time below 1 returns at once.
-        For count = 1 To time Step timed_max
-            Thread.Sleep(timed_max)
+        ' Sleeps in slices of 100 ms with DoEvents between them to keep the form responsive. The
+        ' total rounds up to a whole number of slices, and a time below 1 returns at once.
+        For count = 1 To time Step 100
+            Thread.Sleep(100)
             Application.DoEvents()
         Next
     End Sub
@@ -527,7 +526,7 @@ Partial Public Class formMain
             this_mode = Mid(line, 14, 3)
             this_time1 = Mid(line, 18, 5)
             this_time2 = Mid(line, 24, 5)
-            this_note = Mid(line, min_freq)
+            this_note = Mid(line, 30)
         Else
 
             user_error = "User file "

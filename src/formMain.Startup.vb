@@ -154,9 +154,9 @@ Partial Public Class formMain
         WriteLog("=> Mode(" & mode & ")")
 
         set_mode = mode
-        ' Only def_mode_start is translated. Any other value is sent to the receiver as given
-        ' after "MOD ".
-        If mode = def_mode_start Then
+        ' Only AMW is translated, to the receiver's AM. Any other value is sent to the receiver as
+        ' given after "MOD ".
+        If mode = "AMW" Then
             com_data = "MOD AM" & com_end
         Else
             com_data = "MOD " & set_mode & com_end
@@ -194,9 +194,8 @@ Partial Public Class formMain
     ' ----------------------------------------------------------------------------------
     Private Sub rbAMW_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAMW.Click
         txtMode.Text = AMW
-        ' Passes def_mode_start rather than a mode name. Mode turns it into the "MOD AM" command
-        ' while set_mode keeps def_mode_start.
-        Mode(def_mode_start)
+        ' Mode turns AMW into the "MOD AM" command, while set_mode keeps AMW.
+        Mode("AMW")
     End Sub
 
 End Class

@@ -142,9 +142,9 @@ Partial Public Class formMain
 
                 ' serial_timeout is a shared field, so a command whose first three letters match
                 ' none of FRQ, MOD, RCL or STO keeps the previous value. The delay is then scaled
-                ' with integer division: a delay of 800, a factor of 50 and a timed_max of 100
-                ' give 400 ms.
-                serial_timeout = (serial_timeout * serial_timeout_factor) \ timed_max
+                ' by serial_timeout_factor as a percentage, with integer division: a delay of 800
+                ' and a factor of 50 give 400 ms.
+                serial_timeout = (serial_timeout * serial_timeout_factor) \ 100
 
                 ' The port is opened and closed for every command, so nothing holds it between
                 ' sends. An open or write failure is not caught here.

@@ -247,7 +247,7 @@ Partial Class formMain
         Me.rbAMW.Name = "rbAMW"
         Me.rbAMW.Size = New System.Drawing.Size(40, 20)
         Me.rbAMW.TabIndex = 3
-        Me.rbAMW.Text = def_mode_start
+        Me.rbAMW.Text = "AMW"
         Me.ToolTip1.SetToolTip(Me.rbAMW, "Sets receiver mode to AM")
         Me.rbAMW.UseVisualStyleBackColor = True
         '
@@ -413,7 +413,7 @@ Partial Class formMain
         Me.lblA.Name = "lblA"
         Me.lblA.Size = New System.Drawing.Size(90, 13)
         Me.lblA.TabIndex = 14
-        Me.lblA.Text = AMW
+        Me.lblA.Text = "AM Wide - 7.0kHz"
         Me.ToolTip1.SetToolTip(Me.lblA, "Sets receiver mode to AM")
         '
         'lblAN
@@ -422,9 +422,9 @@ Partial Class formMain
         Me.lblAN.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblAN.Location = New System.Drawing.Point(50, 95)
         Me.lblAN.Name = "lblAN"
-        Me.lblAN.Size = New System.Drawing.Size(timed_max, 13)
+        Me.lblAN.Size = New System.Drawing.Size(100, 13)
         Me.lblAN.TabIndex = 13
-        Me.lblAN.Text = AMN
+        Me.lblAN.Text = "AM Narrow - 2.5kHz"
         Me.ToolTip1.SetToolTip(Me.lblAN, "Sets receiver mode to AMN")
         '
         'lblLSB
@@ -455,7 +455,7 @@ Partial Class formMain
         Me.butModeDown.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.butModeDown.Location = New System.Drawing.Point(175, 55)
         Me.butModeDown.Name = "butModeDown"
-        Me.butModeDown.Size = New System.Drawing.Size(min_freq, 22)
+        Me.butModeDown.Size = New System.Drawing.Size(30, 22)
         Me.butModeDown.TabIndex = 10
         Me.butModeDown.TabStop = False
         Me.butModeDown.Text = ">"
@@ -468,7 +468,7 @@ Partial Class formMain
         Me.butModeUp.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.butModeUp.Location = New System.Drawing.Point(140, 55)
         Me.butModeUp.Name = "butModeUp"
-        Me.butModeUp.Size = New System.Drawing.Size(min_freq, 22)
+        Me.butModeUp.Size = New System.Drawing.Size(30, 22)
         Me.butModeUp.TabIndex = 9
         Me.butModeUp.TabStop = False
         Me.butModeUp.Text = "<"
@@ -488,7 +488,7 @@ Partial Class formMain
         Me.txtPort.Multiline = True
         Me.txtPort.Name = "txtPort"
         Me.txtPort.ReadOnly = True
-        Me.txtPort.Size = New System.Drawing.Size(mem_max, 20)
+        Me.txtPort.Size = New System.Drawing.Size(60, 20)
         Me.txtPort.TabIndex = 0
         Me.txtPort.TabStop = False
         Me.txtPort.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -500,9 +500,9 @@ Partial Class formMain
         Me.cbPortSelect.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbPortSelect.FormattingEnabled = True
         Me.cbPortSelect.ItemHeight = 13
-        Me.cbPortSelect.Location = New System.Drawing.Point(delay_mod, 15)
+        Me.cbPortSelect.Location = New System.Drawing.Point(80, 15)
         Me.cbPortSelect.Name = "cbPortSelect"
-        Me.cbPortSelect.Size = New System.Drawing.Size(mem_max, 21)
+        Me.cbPortSelect.Size = New System.Drawing.Size(60, 21)
         Me.cbPortSelect.TabIndex = 0
         Me.cbPortSelect.TabStop = False
         Me.ToolTip1.SetToolTip(Me.cbPortSelect, "Select/Set Com Port")
@@ -539,7 +539,7 @@ Partial Class formMain
         Me.grpFrequency.Controls.Add(Me.butFreq1)
         Me.grpFrequency.Controls.Add(Me.txtFreq)
         Me.grpFrequency.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpFrequency.Location = New System.Drawing.Point(delay_rcl, 176)
+        Me.grpFrequency.Location = New System.Drawing.Point(230, 176)
         Me.grpFrequency.Name = "grpFrequency"
         Me.grpFrequency.Size = New System.Drawing.Size(215, 233)
         Me.grpFrequency.TabIndex = 17
@@ -551,9 +551,9 @@ Partial Class formMain
         '
         Me.lblBandTune.AutoSize = True
         Me.lblBandTune.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBandTune.Location = New System.Drawing.Point(delay_sto, 64)
+        Me.lblBandTune.Location = New System.Drawing.Point(150, 64)
         Me.lblBandTune.Name = "lblBandTune"
-        Me.lblBandTune.Size = New System.Drawing.Size(mem_max, 13)
+        Me.lblBandTune.Size = New System.Drawing.Size(60, 13)
         Me.lblBandTune.TabIndex = 31
         Me.lblBandTune.Text = "Band Tune"
         Me.ToolTip1.SetToolTip(Me.lblBandTune, "Immediate tune to the start Frequency of a given Band ")
@@ -614,7 +614,7 @@ Partial Class formMain
         '
         Me.lblStepS.AutoSize = True
         Me.lblStepS.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStepS.Location = New System.Drawing.Point(delay_sto, 145)
+        Me.lblStepS.Location = New System.Drawing.Point(150, 145)
         Me.lblStepS.Name = "lblStepS"
         Me.lblStepS.Size = New System.Drawing.Size(50, 13)
         Me.lblStepS.TabIndex = 25
@@ -625,7 +625,7 @@ Partial Class formMain
         '
         Me.lblStepL.AutoSize = True
         Me.lblStepL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStepL.Location = New System.Drawing.Point(delay_sto, 103)
+        Me.lblStepL.Location = New System.Drawing.Point(150, 103)
         Me.lblStepL.Name = "lblStepL"
         Me.lblStepL.Size = New System.Drawing.Size(59, 13)
         Me.lblStepL.TabIndex = 24
@@ -638,7 +638,7 @@ Partial Class formMain
         Me.cbFreqLargeStep.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbFreqLargeStep.FormattingEnabled = True
         Me.cbFreqLargeStep.Items.AddRange(New Object() {"1.00", "2.00", "3.00", "4.00", "5.00", "6.00", "7.00", "8.00", "9.00", "10.0", "15.0", "20.0", "25.0", "30.0", "35.0", "40.0", "45.0", "50.0", "100"})
-        Me.cbFreqLargeStep.Location = New System.Drawing.Point(delay_sto, 120)
+        Me.cbFreqLargeStep.Location = New System.Drawing.Point(150, 120)
         Me.cbFreqLargeStep.Name = "cbFreqLargeStep"
         Me.cbFreqLargeStep.Size = New System.Drawing.Size(55, 21)
         Me.cbFreqLargeStep.TabIndex = 2
@@ -663,7 +663,7 @@ Partial Class formMain
         Me.cbFreqSmallStep.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbFreqSmallStep.FormattingEnabled = True
         Me.cbFreqSmallStep.Items.AddRange(New Object() {"0.01", "0.02", "0.03", "0.04", "0.05", "0.06", "0.07", "0.08", "0.09", "0.10", "0.20", "0.30", "0.40", "0.50", "0.60", "0.70", "0.80", "0.90", "1.00"})
-        Me.cbFreqSmallStep.Location = New System.Drawing.Point(delay_sto, 163)
+        Me.cbFreqSmallStep.Location = New System.Drawing.Point(150, 163)
         Me.cbFreqSmallStep.Name = "cbFreqSmallStep"
         Me.cbFreqSmallStep.Size = New System.Drawing.Size(55, 21)
         Me.cbFreqSmallStep.TabIndex = 3
@@ -686,7 +686,7 @@ Partial Class formMain
         '
         Me.butFreqDownSmall.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butFreqDownSmall.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butFreqDownSmall.Location = New System.Drawing.Point(mem_max, 206)
+        Me.butFreqDownSmall.Location = New System.Drawing.Point(60, 206)
         Me.butFreqDownSmall.Name = "butFreqDownSmall"
         Me.butFreqDownSmall.Size = New System.Drawing.Size(45, 22)
         Me.butFreqDownSmall.TabIndex = 4
@@ -736,7 +736,7 @@ Partial Class formMain
         '
         Me.butFreqClear.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butFreqClear.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butFreqClear.Location = New System.Drawing.Point(timed_max, 135)
+        Me.butFreqClear.Location = New System.Drawing.Point(100, 135)
         Me.butFreqClear.Name = "butFreqClear"
         Me.butFreqClear.Size = New System.Drawing.Size(40, 22)
         Me.butFreqClear.TabIndex = 0
@@ -775,7 +775,7 @@ Partial Class formMain
         '
         Me.butFreq9.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butFreq9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butFreq9.Location = New System.Drawing.Point(timed_max, 54)
+        Me.butFreq9.Location = New System.Drawing.Point(100, 54)
         Me.butFreq9.Name = "butFreq9"
         Me.butFreq9.Size = New System.Drawing.Size(40, 22)
         Me.butFreq9.TabIndex = 0
@@ -816,7 +816,7 @@ Partial Class formMain
         '
         Me.butFreq6.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butFreq6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butFreq6.Location = New System.Drawing.Point(timed_max, 81)
+        Me.butFreq6.Location = New System.Drawing.Point(100, 81)
         Me.butFreq6.Name = "butFreq6"
         Me.butFreq6.Size = New System.Drawing.Size(40, 22)
         Me.butFreq6.TabIndex = 0
@@ -855,7 +855,7 @@ Partial Class formMain
         '
         Me.butFreq3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butFreq3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butFreq3.Location = New System.Drawing.Point(timed_max, 108)
+        Me.butFreq3.Location = New System.Drawing.Point(100, 108)
         Me.butFreq3.Name = "butFreq3"
         Me.butFreq3.Size = New System.Drawing.Size(40, 22)
         Me.butFreq3.TabIndex = 0
@@ -969,7 +969,7 @@ Partial Class formMain
         Me.grpMemLocal.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpMemLocal.Location = New System.Drawing.Point(145, 19)
         Me.grpMemLocal.Name = "grpMemLocal"
-        Me.grpMemLocal.Size = New System.Drawing.Size(mem_max, 66)
+        Me.grpMemLocal.Size = New System.Drawing.Size(60, 66)
         Me.grpMemLocal.TabIndex = 33
         Me.grpMemLocal.TabStop = False
         Me.grpMemLocal.Text = "Local"
@@ -1010,7 +1010,7 @@ Partial Class formMain
         Me.grpFastTune.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpFastTune.Location = New System.Drawing.Point(145, 132)
         Me.grpFastTune.Name = "grpFastTune"
-        Me.grpFastTune.Size = New System.Drawing.Size(mem_max, 58)
+        Me.grpFastTune.Size = New System.Drawing.Size(60, 58)
         Me.grpFastTune.TabIndex = 28
         Me.grpFastTune.TabStop = False
         Me.grpFastTune.Text = "Fast Tune"
@@ -1035,7 +1035,7 @@ Partial Class formMain
         Me.grpMemHF150.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpMemHF150.Location = New System.Drawing.Point(145, 91)
         Me.grpMemHF150.Name = "grpMemHF150"
-        Me.grpMemHF150.Size = New System.Drawing.Size(mem_max, 37)
+        Me.grpMemHF150.Size = New System.Drawing.Size(60, 37)
         Me.grpMemHF150.TabIndex = 32
         Me.grpMemHF150.TabStop = False
         Me.grpMemHF150.Text = "HF-150"
@@ -1049,7 +1049,7 @@ Partial Class formMain
         Me.butMemLoad.Location = New System.Drawing.Point(6, 11)
         Me.butMemLoad.Name = "butMemLoad"
         Me.butMemLoad.Size = New System.Drawing.Size(50, 20)
-        Me.butMemLoad.TabIndex = min_freq
+        Me.butMemLoad.TabIndex = 30
         Me.butMemLoad.TabStop = False
         Me.butMemLoad.Text = "LOAD"
         Me.ToolTip1.SetToolTip(Me.butMemLoad, "Load HF-150 Memories from Local Memories")
@@ -1093,7 +1093,7 @@ Partial Class formMain
         '
         Me.butMemPlus.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butMemPlus.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butMemPlus.Location = New System.Drawing.Point(timed_max, 206)
+        Me.butMemPlus.Location = New System.Drawing.Point(100, 206)
         Me.butMemPlus.Name = "butMemPlus"
         Me.butMemPlus.Size = New System.Drawing.Size(40, 22)
         Me.butMemPlus.TabIndex = 12
@@ -1119,7 +1119,7 @@ Partial Class formMain
         '
         Me.butMemClear.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butMemClear.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butMemClear.Location = New System.Drawing.Point(timed_max, 135)
+        Me.butMemClear.Location = New System.Drawing.Point(100, 135)
         Me.butMemClear.Name = "butMemClear"
         Me.butMemClear.Size = New System.Drawing.Size(40, 22)
         Me.butMemClear.TabIndex = 0
@@ -1132,7 +1132,7 @@ Partial Class formMain
         '
         Me.butMem3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butMem3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butMem3.Location = New System.Drawing.Point(timed_max, 108)
+        Me.butMem3.Location = New System.Drawing.Point(100, 108)
         Me.butMem3.Name = "butMem3"
         Me.butMem3.Size = New System.Drawing.Size(40, 22)
         Me.butMem3.TabIndex = 3
@@ -1145,7 +1145,7 @@ Partial Class formMain
         '
         Me.butMem6.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butMem6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butMem6.Location = New System.Drawing.Point(timed_max, 81)
+        Me.butMem6.Location = New System.Drawing.Point(100, 81)
         Me.butMem6.Name = "butMem6"
         Me.butMem6.Size = New System.Drawing.Size(40, 22)
         Me.butMem6.TabIndex = 6
@@ -1237,7 +1237,7 @@ Partial Class formMain
         '
         Me.butMem9.Cursor = System.Windows.Forms.Cursors.Hand
         Me.butMem9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.butMem9.Location = New System.Drawing.Point(timed_max, 54)
+        Me.butMem9.Location = New System.Drawing.Point(100, 54)
         Me.butMem9.Name = "butMem9"
         Me.butMem9.Size = New System.Drawing.Size(40, 22)
         Me.butMem9.TabIndex = 9
@@ -1289,7 +1289,7 @@ Partial Class formMain
         '
         Me.txtFrequencyMHz.Cursor = System.Windows.Forms.Cursors.No
         Me.txtFrequencyMHz.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtFrequencyMHz.Location = New System.Drawing.Point(10, mem_max)
+        Me.txtFrequencyMHz.Location = New System.Drawing.Point(10, 60)
         Me.txtFrequencyMHz.Name = "txtFrequencyMHz"
         Me.txtFrequencyMHz.ReadOnly = True
         Me.txtFrequencyMHz.Size = New System.Drawing.Size(130, 35)
@@ -1351,7 +1351,7 @@ Partial Class formMain
         Me.grpFreqDisplay.Controls.Add(Me.lblFrequencyMHz)
         Me.grpFreqDisplay.Controls.Add(Me.lblFrequencykHz)
         Me.grpFreqDisplay.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.grpFreqDisplay.Location = New System.Drawing.Point(delay_rcl, 77)
+        Me.grpFreqDisplay.Location = New System.Drawing.Point(230, 77)
         Me.grpFreqDisplay.Name = "grpFreqDisplay"
         Me.grpFreqDisplay.Size = New System.Drawing.Size(215, 98)
         Me.grpFreqDisplay.TabIndex = 23
@@ -1363,7 +1363,7 @@ Partial Class formMain
         '
         Me.lblBand.AutoSize = True
         Me.lblBand.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBand.Location = New System.Drawing.Point(170, mem_max)
+        Me.lblBand.Location = New System.Drawing.Point(170, 60)
         Me.lblBand.Name = "lblBand"
         Me.lblBand.Size = New System.Drawing.Size(32, 13)
         Me.lblBand.TabIndex = 25
@@ -1420,7 +1420,7 @@ Partial Class formMain
         Me.txtMemMatch.Location = New System.Drawing.Point(92, 15)
         Me.txtMemMatch.Name = "txtMemMatch"
         Me.txtMemMatch.ReadOnly = True
-        Me.txtMemMatch.Size = New System.Drawing.Size(min_freq, 20)
+        Me.txtMemMatch.Size = New System.Drawing.Size(30, 20)
         Me.txtMemMatch.TabIndex = 27
         Me.txtMemMatch.TabStop = False
         Me.txtMemMatch.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -1485,7 +1485,7 @@ Partial Class formMain
         Me.grpMemScan.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpMemScan.Location = New System.Drawing.Point(10, 204)
         Me.grpMemScan.Name = "grpMemScan"
-        Me.grpMemScan.Size = New System.Drawing.Size(delay_sto, 120)
+        Me.grpMemScan.Size = New System.Drawing.Size(150, 120)
         Me.grpMemScan.TabIndex = 5
         Me.grpMemScan.TabStop = False
         Me.grpMemScan.Text = "Memory Scan"
@@ -1541,7 +1541,7 @@ Partial Class formMain
         '
         Me.txtScanM2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.txtScanM2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtScanM2.Location = New System.Drawing.Point(76, min_freq)
+        Me.txtScanM2.Location = New System.Drawing.Point(76, 30)
         Me.txtScanM2.MaxLength = 2
         Me.txtScanM2.Name = "txtScanM2"
         Me.txtScanM2.Size = New System.Drawing.Size(66, 20)
@@ -1553,7 +1553,7 @@ Partial Class formMain
         '
         Me.txtScanM1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.txtScanM1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtScanM1.Location = New System.Drawing.Point(6, min_freq)
+        Me.txtScanM1.Location = New System.Drawing.Point(6, 30)
         Me.txtScanM1.MaxLength = 2
         Me.txtScanM1.Name = "txtScanM1"
         Me.txtScanM1.Size = New System.Drawing.Size(66, 20)
@@ -1619,7 +1619,7 @@ Partial Class formMain
         Me.grpFreqScan.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.grpFreqScan.Location = New System.Drawing.Point(10, 83)
         Me.grpFreqScan.Name = "grpFreqScan"
-        Me.grpFreqScan.Size = New System.Drawing.Size(delay_sto, 120)
+        Me.grpFreqScan.Size = New System.Drawing.Size(150, 120)
         Me.grpFreqScan.TabIndex = 4
         Me.grpFreqScan.TabStop = False
         Me.grpFreqScan.Text = "Frequency Scan"
@@ -1665,12 +1665,12 @@ Partial Class formMain
         Me.cbScanFStep.Cursor = System.Windows.Forms.Cursors.Hand
         Me.cbScanFStep.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbScanFStep.FormattingEnabled = True
-        Me.cbScanFStep.Items.AddRange(New Object() {"0.1", def_freq_step_small, def_freq_step_large, "2.0", "5.0", "10.0", "20.0", "50.0", "100.0", "500.0", "1000.0"})
+        Me.cbScanFStep.Items.AddRange(New Object() {"0.1", "0.5", "1.0", "2.0", "5.0", "10.0", "20.0", "50.0", "100.0", "500.0", "1000.0"})
         Me.cbScanFStep.Location = New System.Drawing.Point(6, 68)
         Me.cbScanFStep.Name = "cbScanFStep"
         Me.cbScanFStep.Size = New System.Drawing.Size(66, 21)
         Me.cbScanFStep.TabIndex = 5
-        Me.cbScanFStep.Text = def_freq_step_large
+        Me.cbScanFStep.Text = "1.0"
         Me.ToolTip1.SetToolTip(Me.cbScanFStep, "Set Frequency Step size")
         '
         'lblSanFStop
@@ -1699,7 +1699,7 @@ Partial Class formMain
         '
         Me.txtScanF2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.txtScanF2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtScanF2.Location = New System.Drawing.Point(76, min_freq)
+        Me.txtScanF2.Location = New System.Drawing.Point(76, 30)
         Me.txtScanF2.MaxLength = 9
         Me.txtScanF2.Name = "txtScanF2"
         Me.txtScanF2.Size = New System.Drawing.Size(66, 20)
@@ -1710,7 +1710,7 @@ Partial Class formMain
         '
         Me.txtScanF1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.txtScanF1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtScanF1.Location = New System.Drawing.Point(6, min_freq)
+        Me.txtScanF1.Location = New System.Drawing.Point(6, 30)
         Me.txtScanF1.MaxLength = 9
         Me.txtScanF1.Multiline = True
         Me.txtScanF1.Name = "txtScanF1"
@@ -1808,7 +1808,7 @@ Partial Class formMain
         Me.txtTuningMode.Location = New System.Drawing.Point(10, 15)
         Me.txtTuningMode.Name = "txtTuningMode"
         Me.txtTuningMode.ReadOnly = True
-        Me.txtTuningMode.Size = New System.Drawing.Size(delay_sto, 20)
+        Me.txtTuningMode.Size = New System.Drawing.Size(150, 20)
         Me.txtTuningMode.TabIndex = 0
         Me.txtTuningMode.TabStop = False
         '
@@ -1936,7 +1936,7 @@ Partial Class formMain
         Me.lblMem.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblMem.Location = New System.Drawing.Point(8, 14)
         Me.lblMem.Name = "lblMem"
-        Me.lblMem.Size = New System.Drawing.Size(min_freq, 13)
+        Me.lblMem.Size = New System.Drawing.Size(30, 13)
         Me.lblMem.TabIndex = 4
         Me.lblMem.Text = "Mem"
         Me.ToolTip1.SetToolTip(Me.lblMem, "Current memory Location")
@@ -2004,7 +2004,7 @@ Partial Class formMain
         Me.gpClock.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.gpClock.Location = New System.Drawing.Point(10, 115)
         Me.gpClock.Name = "gpClock"
-        Me.gpClock.Size = New System.Drawing.Size(215, mem_max)
+        Me.gpClock.Size = New System.Drawing.Size(215, 60)
         Me.gpClock.TabIndex = 26
         Me.gpClock.TabStop = False
         Me.gpClock.Text = "Clock Display"
@@ -2131,7 +2131,7 @@ Partial Class formMain
         Me.grpFreqBar.Location = New System.Drawing.Point(10, 36)
         Me.grpFreqBar.Name = "grpFreqBar"
         Me.grpFreqBar.Size = New System.Drawing.Size(435, 38)
-        Me.grpFreqBar.TabIndex = min_freq
+        Me.grpFreqBar.TabIndex = 30
         Me.grpFreqBar.TabStop = False
         Me.grpFreqBar.Text = "Frequency Bar"
         Me.ToolTip1.SetToolTip(Me.grpFreqBar, "Frequency Bar Group - graphically displays currently tuned Frequency within a ran" & _
@@ -2269,7 +2269,7 @@ Partial Class formMain
         Me.butNotepadTop.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.butNotepadTop.Location = New System.Drawing.Point(760, 15)
         Me.butNotepadTop.Name = "butNotepadTop"
-        Me.butNotepadTop.Size = New System.Drawing.Size(mem_max, 20)
+        Me.butNotepadTop.Size = New System.Drawing.Size(60, 20)
         Me.butNotepadTop.TabIndex = 12
         Me.butNotepadTop.Text = "Top"
         Me.ToolTip1.SetToolTip(Me.butNotepadTop, "Scroll to Top of Notepad")
@@ -2281,7 +2281,7 @@ Partial Class formMain
         Me.butNotepadBot.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.butNotepadBot.Location = New System.Drawing.Point(760, 41)
         Me.butNotepadBot.Name = "butNotepadBot"
-        Me.butNotepadBot.Size = New System.Drawing.Size(mem_max, 20)
+        Me.butNotepadBot.Size = New System.Drawing.Size(60, 20)
         Me.butNotepadBot.TabIndex = 11
         Me.butNotepadBot.Text = "Bottom"
         Me.ToolTip1.SetToolTip(Me.butNotepadBot, "Scroll to Bottom of Notepad")
@@ -2294,7 +2294,7 @@ Partial Class formMain
         Me.butNotePadRestore.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.butNotePadRestore.Location = New System.Drawing.Point(760, 103)
         Me.butNotePadRestore.Name = "butNotePadRestore"
-        Me.butNotePadRestore.Size = New System.Drawing.Size(mem_max, 20)
+        Me.butNotePadRestore.Size = New System.Drawing.Size(60, 20)
         Me.butNotePadRestore.TabIndex = 2
         Me.butNotePadRestore.TabStop = False
         Me.butNotePadRestore.Text = "Restore"
@@ -2308,7 +2308,7 @@ Partial Class formMain
         Me.butNotepadClear.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.butNotepadClear.Location = New System.Drawing.Point(760, 77)
         Me.butNotepadClear.Name = "butNotepadClear"
-        Me.butNotepadClear.Size = New System.Drawing.Size(mem_max, 20)
+        Me.butNotepadClear.Size = New System.Drawing.Size(60, 20)
         Me.butNotepadClear.TabIndex = 1
         Me.butNotepadClear.TabStop = False
         Me.butNotepadClear.Text = "Clear"
