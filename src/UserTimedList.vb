@@ -2,7 +2,7 @@ Imports System.Math
 
 Public Class UserTimedList
 
-    Public user_time_tune_done(100) As Boolean
+    Public user_time_tune_done(formMain.timed_max) As Boolean
     Public user_time_tune_last_index As Integer
     Public form_loaded As Boolean
 

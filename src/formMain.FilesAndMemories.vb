@@ -150,7 +150,7 @@ Partial Public Class formMain
             ' per slot, and an empty slot gives a blank line.
             My.Computer.FileSystem.WriteAllText(mem_file, x, False)
 
-            For i = 1 To mem_max
+            For i = mem_min To mem_max
                 If i = 1 Then
                     b = True
                 Else
@@ -463,7 +463,7 @@ Partial Public Class formMain
         Me.Cursor = Cursors.WaitCursor
         ' Each slot is tuned from the local memory array and then stored into the receiver with
         ' STO, so the receiver ends up holding the local contents.
-        For i = 1 To mem_max
+        For i = mem_min To mem_max
             ' Str puts a leading space before non-negative numbers, so the slot text passed on
             ' reads like " 7", and the STO command carries that space.
             Memory_Tune(Str(i))
@@ -576,7 +576,7 @@ Partial Public Class formMain
         best_diff = 30000.0
 
         memory_index = 0
-        For mi = 1 To mem_max
+        For mi = mem_min To mem_max
 
             ' An empty slot reads as 0, so its gap equals the frequency itself.
             difference = Val(frequency) - Val(Mid(memory(mi), 8, 9))

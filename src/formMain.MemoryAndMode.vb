@@ -169,7 +169,7 @@ Partial Public Class formMain
     End Sub
     Private Sub txtMemory_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMemory.KeyDown
         ' Either key acts like clicking the Set button.
-        If e.KeyCode = 43 Then butMemSet.PerformClick()
+        If e.KeyCode = Keys.Execute Then butMemSet.PerformClick()
         If e.KeyCode = Keys.Enter Then butMemSet.PerformClick()
     End Sub
 

@@ -49,7 +49,7 @@ Partial Public Class formMain
 
     ''' <summary>
     ''' Len counts characters, not bytes. Int truncates, so 1536 gives 1 KB and 3,000,000 gives 2
-    ''' MB. Anything above 5242880 (5 * 1024 * 1024) turns the label red.
+    ''' MB. Anything above notepad_warn_size MB turns the label red.
     ''' </summary>
     Private Sub Notepad_Check_Size(ByVal data As String)
         Dim notepad_size As Integer
@@ -58,8 +58,8 @@ Partial Public Class formMain
         notepad_size = Len(data)
         notepad_sizeMB = Int(notepad_size / 1024 / 1024)
         notepad_sizeKB = Int(notepad_size / 1024)
-        If notepad_size > 5242880 Then
-            lblNotepadSize.Text = "WARNING! Data size of " & notepad_sizeMB & " MB exceeds recommended " & 5 & " MB"
+        If notepad_size > notepad_warn_size * 1048576 Then
+            lblNotepadSize.Text = "WARNING! Data size of " & notepad_sizeMB & " MB exceeds recommended " & notepad_warn_size & " MB"
             lblNotepadSize.ForeColor = Color.Red
         Else
             If notepad_size < 1024 Then

@@ -246,13 +246,13 @@ Partial Public Class formMain
         If scan_F1 = "" Or scan_F2 = "" Then
             Error_Message.txtError_Message.Text = "You must enter a Start and End Frequency for scan"
             Error_Message.ShowDialog()
-        ElseIf Val(scan_F1) < 30 Then
+        ElseIf Val(scan_F1) < min_freq Then
             Error_Message.txtError_Message.Text = "Start Frequency below" & min_freq & " kHz"
             Error_Message.ShowDialog()
         ElseIf Val(scan_F1) > max_freq Then
             Error_Message.txtError_Message.Text = "Start Frequency exceeds" & max_freq & " kHz"
             Error_Message.ShowDialog()
-        ElseIf Val(scan_F2) < 30 Then
+        ElseIf Val(scan_F2) < min_freq Then
             Error_Message.txtError_Message.Text = "End Frequency below" & min_freq & " kHz"
             Error_Message.ShowDialog()
         ElseIf Val(scan_F2) > max_freq Then
@@ -347,16 +347,16 @@ Partial Public Class formMain
         If scan_M1 = "" Or scan_M2 = "" Then
             Error_Message.txtError_Message.Text = "You must enter a Start and End Memory for scan"
             Error_Message.ShowDialog()
-        ElseIf Val(scan_M1) < 1 Then
-            Error_Message.txtError_Message.Text = "Start Memory " & scan_M1 & " below Memory " & 1
+        ElseIf Val(scan_M1) < mem_min Then
+            Error_Message.txtError_Message.Text = "Start Memory " & scan_M1 & " below Memory " & mem_min
             Error_Message.ShowDialog()
-        ElseIf Val(scan_M1) > 60 Then
+        ElseIf Val(scan_M1) > mem_max Then
             Error_Message.txtError_Message.Text = "Start Memory " & scan_M1 & " exceeds Memory " & mem_max
             Error_Message.ShowDialog()
-        ElseIf Val(scan_M2) < 1 Then
-            Error_Message.txtError_Message.Text = "End Memory " & scan_M2 & " below Memory " & 1
+        ElseIf Val(scan_M2) < mem_min Then
+            Error_Message.txtError_Message.Text = "End Memory " & scan_M2 & " below Memory " & mem_min
             Error_Message.ShowDialog()
-        ElseIf Val(scan_M2) > 60 Then
+        ElseIf Val(scan_M2) > mem_max Then
             Error_Message.txtError_Message.Text = "End Memory " & scan_M2 & " exceeds Memory " & mem_max
             Error_Message.ShowDialog()
         ElseIf Val(scan_M2) <= Val(scan_M1) Then
@@ -567,7 +567,7 @@ Partial Public Class formMain
             End If
         Next
 
-        If Val(this_mem) < 1 Or Val(this_mem) > 60 Then
+        If Val(this_mem) < mem_min Or Val(this_mem) > mem_max Then
 
             Error_Message.txtError_Message.Text = user_error & "memory out of bounds - " & data
 
@@ -587,7 +587,7 @@ Partial Public Class formMain
             End If
         Next
 
-        If Val(this_freq) < 30 Or Val(this_freq) > max_freq Then
+        If Val(this_freq) < min_freq Or Val(this_freq) > max_freq Then
 
             Error_Message.txtError_Message.Text = user_error & "frequency out of bounds - " & data
 

@@ -70,11 +70,11 @@ Partial Public Class formMain
         mem_file = ".\hf150-mem.ini"
         note_file = ".\hf150-note.ini"
         log_file = ".\hf150-runlog.log"
-        port_name = ""
+        port_name = def_port_name
         port_rate = def_port_rate
-        port_parity = Ports.Parity.None
-        port_data_bits = 8
-        port_stop_bits = Ports.StopBits.One
+        port_parity = def_port_parity
+        port_data_bits = def_port_data_bits
+        port_stop_bits = def_port_stop_bits
         com_data = ""
         ' Every command sent to the receiver ends with CR LF.
         com_end = vbNewLine

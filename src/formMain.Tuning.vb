@@ -382,7 +382,7 @@ Partial Public Class formMain
         If set_freq <> "" Then
             ' The lower limit is checked for every frequency given, typed or stepped. A rejected
             ' or empty entry falls back to cur_freq.
-            If Val(set_freq) < 30 Then
+            If Val(set_freq) < min_freq Then
                 Error_Message.txtError_Message.Text = "Frequency below " & min_freq & " kHz"
                 Error_Message.ShowDialog()
                 set_freq = ""
@@ -637,13 +637,13 @@ Partial Public Class formMain
 
         ' Memory numbers must be 1 to 60. Anything else, including "0", an empty box or a
         ' non-digit, leaves the box empty; only values above 60 show an error.
-        If Val(mem) > 60 Then
+        If Val(mem) > mem_max Then
             Error_Message.txtError_Message.Text = "Memory " & mem & " exceeds memory " & mem_max & " location"
             Error_Message.ShowDialog()
             mem = ""
         End If
 
-        If Val(mem) < 1 Then
+        If Val(mem) < mem_min Then
             mem = ""
         End If
 
@@ -835,14 +835,14 @@ Partial Public Class formMain
 
         ' With the box empty, stepping starts from cur_mem, and 60 wraps to 1.
         If txtMemory.Text = "" Then
-            If Val(cur_mem) = 60 Then
-                txtMemory.Text = 1
+            If Val(cur_mem) = mem_max Then
+                txtMemory.Text = mem_min
             Else
                 txtMemory.Text = Val(cur_mem) + 1
             End If
         Else
-            If Val(txtMemory.Text) = 60 Then
-                txtMemory.Text = 1
+            If Val(txtMemory.Text) = mem_max Then
+                txtMemory.Text = mem_min
             Else
                 txtMemory.Text = Val(txtMemory.Text) + 1
             End If
@@ -872,13 +872,13 @@ Partial Public Class formMain
 
         ' With the box empty, stepping starts from cur_mem, and 1 wraps to mem_max.
         If txtMemory.Text = "" Then
-            If Val(cur_mem) = 1 Then
+            If Val(cur_mem) = mem_min Then
                 txtMemory.Text = mem_max
             Else
                 txtMemory.Text = Val(cur_mem) - 1
             End If
         Else
-            If Val(txtMemory.Text) = 1 Then
+            If Val(txtMemory.Text) = mem_min Then
                 txtMemory.Text = mem_max
             Else
                 txtMemory.Text = Val(txtMemory.Text) - 1

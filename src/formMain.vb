@@ -120,7 +120,7 @@ Partial Public Class formMain
     ''' VB sizes arrays by upper bound, so this holds 61 slots, 0 to 60. A channel number from
     ''' mem_min to mem_max can index it directly.
     ''' </summary>
-    Public memory(60) As String
+    Public memory(mem_max) As String
     Public fset_mem As String
     Public mem_loc_store As Boolean
     Public mem_loc_recall As Boolean
