@@ -12,7 +12,6 @@ Public Class UserTimedList
         Dim max_list_index As Integer
         Dim load_time1, load_time2, load_time3, load_time4 As Double
         Dim list_done(formMain.user_timed_data_count) As Boolean
-        Dim top_line_to_display As String
         Dim list_lines(formMain.user_timed_data_count) As String
 
         Dim j, i As Integer
@@ -139,7 +138,7 @@ Public Class UserTimedList
             time2 = Mid(formMain.user_timed_data(i), 21, 5)
             comment = Mid(formMain.user_timed_data(i), 27)
 
-            output_line = "" & frequency & "  " & mode & "  " & time1 & "  " & time2 & "  " & comment
+            output_line = frequency & "  " & mode & "  " & time1 & "  " & time2 & "  " & comment
 
             display_lines = display_lines & output_line & vbCrLf
 

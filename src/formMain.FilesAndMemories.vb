@@ -134,7 +134,6 @@ Partial Public Class formMain
     End Sub
 
     Private Sub Write_Mem_Data()
-        Dim b As Boolean
         Dim i As Integer
         Dim x As String         'File read buffer
 
@@ -151,14 +150,8 @@ Partial Public Class formMain
             My.Computer.FileSystem.WriteAllText(mem_file, x, False)
 
             For i = mem_min To mem_max
-                If i = 1 Then
-                    b = True
-                Else
-                    b = True
-                End If
-
                 x = memory(i) & vbCrLf
-                My.Computer.FileSystem.WriteAllText(mem_file, x, b)
+                My.Computer.FileSystem.WriteAllText(mem_file, x, True)
             Next i
         End If
         WriteLog("<= Write_Mem_Data()")
@@ -174,11 +167,6 @@ Partial Public Class formMain
         Dim mem_num As Integer
 
         WriteLog("=> Read_Mem_Data()")
-
-
-        ' For some unknown reason "\n" does not have it's normal escape meaning?!?!?!
-        Dim vbLf As String
-        vbLf = Chr(10)
 
         mem_valid_chars = valid_chars & vbCrLf
 
@@ -262,17 +250,11 @@ Partial Public Class formMain
         Dim t1 As String        'User Data Time 1
         Dim t2 As String        'User Data Time 2
         Dim cmt As String       'User Data Comment
-        Dim tmp As String
-
-        ' For some unknown reason "\n" does not have it's normal escape meaning?!?!?!
-        Dim vbLf As String
-        vbLf = Chr(10)
 
         WriteLog("=> Read_User_Tuning_Data()")
 
         user_tuning_valid_chars = valid_chars & vbCrLf
 
-        tmp = ""
         If read_type = "instant" Then
             file_path = user_tuning_file
 
@@ -340,7 +322,7 @@ Partial Public Class formMain
                                     t2 = Mid(file_d, 21, 5)
                                     cmt = Mid(file_d, 27)
 
-                                    mem_l = "" & freq & "  " & mode & "  " & t1 & "  " & t2 & "  " & cmt
+                                    mem_l = freq & "  " & mode & "  " & t1 & "  " & t2 & "  " & cmt
 
                                     ' Items are appended, and the list box is not cleared here.
                                     UserTuningList.ListBox_UserTuning.Items.Add(mem_l)
@@ -603,13 +585,13 @@ Partial Public Class formMain
         If best_freq > 0 And best_freq <= 10 Then
             ' Assigning the Double to an Integer rounds to the nearest whole number, so a gap of
             ' 2.6 shows as 3.
-            freq = Val(best_freq)
+            freq = best_freq
             Me.MemFreqHigh.Value = freq
             Me.MemFreqLow.Value = 0
         End If
 
         If best_freq < 0 And best_freq >= -10 Then
-            freq = Val(best_freq)
+            freq = best_freq
             Me.MemFreqLow.Value = 0 - freq
             Me.MemFreqHigh.Value = 0
         End If

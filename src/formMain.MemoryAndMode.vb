@@ -243,7 +243,6 @@ Partial Public Class formMain
 
         Dim valid_data As String
         Dim maxk As Integer
-        Dim cont As Boolean
 
         valid_data = valid_chars & vbCr & vbLf  'allow special chsrs
 
@@ -260,97 +259,94 @@ Partial Public Class formMain
                     If B = ";" Or B = vbCr Or _
                        B = vbLf Or B = Chr(3) Then
                         A = LTrim(A)
-                        cont = True
-                        ' cont is always True here, so each test reduces to the bracketed prefix
-                        ' match, and the first matching branch wins.
-                        If cont = (Mid(A, 1, 13) = "ini_log_flag=") Then
-                            If String.Compare((Mid(A, 14)), "True", True) = 0 Then
+                        If Mid(A, 1, 13) = "ini_log_flag=" Then
+                            If String.Compare(Mid(A, 14), "True", True) = 0 Then
                                 log_data_flag = True
                                 WriteLog("Read_Ini_Data()")
                             End If
-                        ElseIf cont = (Mid(A, 1, 26) = "ini_serial_timeout_factor=") Then
+                        ElseIf Mid(A, 1, 26) = "ini_serial_timeout_factor=" Then
                             ' CInt raises an exception on a non-numeric value, whereas the Val
                             ' calls below give 0 for the same input.
                             serial_timeout_factor = CInt(Mid(A, 27))
-                        ElseIf cont = (InStr(valid_comment_chars, Mid(A, 1, 1)) > 0) Then
+                        ElseIf InStr(valid_comment_chars, Mid(A, 1, 1)) > 0 Then
                             GoTo reject_line
-                        ElseIf cont = (Mid(A, 1, 9) = "ini_freq=") Then
+                        ElseIf Mid(A, 1, 9) = "ini_freq=" Then
                             ' Each Mid start is the prefix length plus one; "ini_freq=7100" gives
                             ' "7100".
                             set_freq = Mid(A, 10)
                             cur_freq = Mid(A, 10)
                             prev_freq = Mid(A, 10)
-                        ElseIf cont = (Mid(A, 1, 9) = "ini_mode=") Then
+                        ElseIf Mid(A, 1, 9) = "ini_mode=" Then
                             set_mode = Mid(A, 10)
-                        ElseIf cont = (Mid(A, 1, 9) = "ini_port=") Then
+                        ElseIf Mid(A, 1, 9) = "ini_port=" Then
                             ini_port = Mid(A, 10)
-                        ElseIf cont = (Mid(A, 1, 9) = "ini_stps=") Then
+                        ElseIf Mid(A, 1, 9) = "ini_stps=" Then
                             freq_step_small = Mid(A, 10)
-                        ElseIf cont = (Mid(A, 1, 9) = "ini_stpl=") Then
+                        ElseIf Mid(A, 1, 9) = "ini_stpl=" Then
                             freq_step_large = Mid(A, 10)
-                        ElseIf cont = (Mid(A, 1, 20) = "ini_main_form_pos_x=") Then
+                        ElseIf Mid(A, 1, 20) = "ini_main_form_pos_x=" Then
                             main_form_pos_x = Val(Mid(A, 21))
-                        ElseIf cont = (Mid(A, 1, 20) = "ini_main_form_pos_y=") Then
+                        ElseIf Mid(A, 1, 20) = "ini_main_form_pos_y=" Then
                             main_form_pos_y = Val(Mid(A, 21))
-                        ElseIf cont = (Mid(A, 1, 20) = "ini_user_list_pos_x=") Then
+                        ElseIf Mid(A, 1, 20) = "ini_user_list_pos_x=" Then
                             user_list_pos_x = Val(Mid(A, 21))
-                        ElseIf cont = (Mid(A, 1, 20) = "ini_user_list_pos_y=") Then
+                        ElseIf Mid(A, 1, 20) = "ini_user_list_pos_y=" Then
                             user_list_pos_y = Val(Mid(A, 21))
-                        ElseIf cont = (Mid(A, 1, 20) = "ini_user_list_width=") Then
+                        ElseIf Mid(A, 1, 20) = "ini_user_list_width=" Then
                             user_list_width = Val(Mid(A, 21))
-                        ElseIf cont = (Mid(A, 1, 21) = "ini_user_list_height=") Then
+                        ElseIf Mid(A, 1, 21) = "ini_user_list_height=" Then
                             user_list_height = Val(Mid(A, 22))
-                        ElseIf cont = (Mid(A, 1, 25) = "ini_user_list_last_index=") Then
+                        ElseIf Mid(A, 1, 25) = "ini_user_list_last_index=" Then
                             user_list_last_index = Val(Mid(A, 26))
-                        ElseIf cont = (Mid(A, 1, 28) = "ini_user_list_last_filename=") Then
+                        ElseIf Mid(A, 1, 28) = "ini_user_list_last_filename=" Then
                             user_list_last_filename = Mid(A, 29)
                             user_list_last_filename.Trim()
-                        ElseIf cont = (Mid(A, 1, 22) = "ini_memory_list_pos_x=") Then
+                        ElseIf Mid(A, 1, 22) = "ini_memory_list_pos_x=" Then
                             memory_list_pos_x = Val(Mid(A, 23))
-                        ElseIf cont = (Mid(A, 1, 22) = "ini_memory_list_pos_y=") Then
+                        ElseIf Mid(A, 1, 22) = "ini_memory_list_pos_y=" Then
                             memory_list_pos_y = Val(Mid(A, 23))
-                        ElseIf cont = (Mid(A, 1, 22) = "ini_memory_list_width=") Then
+                        ElseIf Mid(A, 1, 22) = "ini_memory_list_width=" Then
                             memory_list_width = Val(Mid(A, 23))
-                        ElseIf cont = (Mid(A, 1, 23) = "ini_memory_list_height=") Then
+                        ElseIf Mid(A, 1, 23) = "ini_memory_list_height=" Then
                             memory_list_height = Val(Mid(A, 24))
-                        ElseIf cont = (Mid(A, 1, 27) = "ini_memory_list_last_index=") Then
+                        ElseIf Mid(A, 1, 27) = "ini_memory_list_last_index=" Then
                             memory_list_last_index = Val(Mid(A, 28))
-                        ElseIf cont = (Mid(A, 1, 21) = "ini_timed_list_pos_x=") Then
+                        ElseIf Mid(A, 1, 21) = "ini_timed_list_pos_x=" Then
                             user_timed_list_pos_x = Val(Mid(A, 22))
-                        ElseIf cont = (Mid(A, 1, 21) = "ini_timed_list_pos_y=") Then
+                        ElseIf Mid(A, 1, 21) = "ini_timed_list_pos_y=" Then
                             user_timed_list_pos_y = Val(Mid(A, 22))
-                        ElseIf cont = (Mid(A, 1, 26) = "ini_user_timed_list_width=") Then
+                        ElseIf Mid(A, 1, 26) = "ini_user_timed_list_width=" Then
                             user_timed_list_width = Val(Mid(A, 27))
-                        ElseIf cont = (Mid(A, 1, 27) = "ini_user_timed_list_height=") Then
+                        ElseIf Mid(A, 1, 27) = "ini_user_timed_list_height=" Then
                             user_timed_list_height = Val(Mid(A, 28))
-                        ElseIf cont = (Mid(A, 1, 12) = "ini_scan_f1=") Then
+                        ElseIf Mid(A, 1, 12) = "ini_scan_f1=" Then
                             Me.txtScanF1.Text = Mid(A, 13)
                             scan_F1 = Mid(A, 13)
-                        ElseIf cont = (Mid(A, 1, 12) = "ini_scan_f2=") Then
+                        ElseIf Mid(A, 1, 12) = "ini_scan_f2=" Then
                             Me.txtScanF2.Text = Mid(A, 13)
                             scan_F2 = Mid(A, 13)
-                        ElseIf cont = (Mid(A, 1, 16) = "ini_scan_f_step=") Then
+                        ElseIf Mid(A, 1, 16) = "ini_scan_f_step=" Then
                             Me.cbScanFStep.Text = Mid(A, 17)
-                        ElseIf cont = (Mid(A, 1, 16) = "ini_scan_fdelay=") Then
+                        ElseIf Mid(A, 1, 16) = "ini_scan_fdelay=" Then
                             Me.cbScanFDelay.Text = Mid(A, 17)
-                        ElseIf cont = (Mid(A, 1, 19) = "ini_freq_scan_loop=") Then
+                        ElseIf Mid(A, 1, 19) = "ini_freq_scan_loop=" Then
                             ' The loop flags are only ever set True here, so "False" or a missing
                             ' entry leaves the current state.
-                            If String.Compare((Mid(A, 20)), "True", True) = 0 Then
+                            If String.Compare(Mid(A, 20), "True", True) = 0 Then
                                 freq_scan_loop = True
                                 CheckBoxFreqScanLoop.Checked = True
                                 CheckBoxFreqScanLoop.CheckState = CheckState.Checked
                             End If
-                        ElseIf cont = (Mid(A, 1, 12) = "ini_scan_m1=") Then
+                        ElseIf Mid(A, 1, 12) = "ini_scan_m1=" Then
                             Me.txtScanM1.Text = Mid(A, 13)
                             scan_M1 = Mid(A, 13)
-                        ElseIf cont = (Mid(A, 1, 12) = "ini_scan_m2=") Then
+                        ElseIf Mid(A, 1, 12) = "ini_scan_m2=" Then
                             Me.txtScanM2.Text = Mid(A, 13)
                             scan_M2 = Mid(A, 13)
-                        ElseIf cont = (Mid(A, 1, 16) = "ini_scan_mdelay=") Then
+                        ElseIf Mid(A, 1, 16) = "ini_scan_mdelay=" Then
                             cbScanMDelay.Text = Mid(A, 17)
-                        ElseIf cont = (Mid(A, 1, 18) = "ini_mem_scan_loop=") Then
-                            If String.Compare((Mid(A, 19)), "True", True) = 0 Then
+                        ElseIf Mid(A, 1, 18) = "ini_mem_scan_loop=" Then
+                            If String.Compare(Mid(A, 19), "True", True) = 0 Then
                                 mem_scan_loop = True
                                 CheckBoxMemScanLoop.Checked = True
                                 CheckBoxMemScanLoop.CheckState = CheckState.Checked

@@ -97,10 +97,8 @@ Partial Public Class formMain
             Dim dialog_result As System.Windows.Forms.DialogResult = OpenFileDialog1.ShowDialog() ' Open the file select dialog box
 
             If dialog_result = System.Windows.Forms.DialogResult.OK AndAlso Not IsNothing(OpenFileDialog1.FileName) Then
-                Dim fpath As String
                 ' The full path is kept, so a file in any folder is read from where it was chosen.
-                fpath = OpenFileDialog1.FileName
-                user_timed_file = fpath
+                user_timed_file = OpenFileDialog1.FileName
                 Read_User_Tuning_Data("timed")
                 UserTimedList.Show()
             End If

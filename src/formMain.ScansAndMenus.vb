@@ -129,14 +129,12 @@ Partial Public Class formMain
     End Sub
     Public Sub Read_Notepad_Data()
         Dim in_file As String
-        Dim line As String
 
         WriteLog("=> Read_Notepad_Data()")
         ' With no notepad file, the notepad is left untouched and no startup stamp is added.
         If My.Computer.FileSystem.FileExists(note_file) Then
             in_file = My.Computer.FileSystem.ReadAllText(note_file)
             txtNotepad.Text = in_file
-            line = ""
             ' A timestamped startup marker is added after the saved text, and the view then
             ' scrolls to the end.
             txtNotepad.Text = txtNotepad.Text & vbCrLf & txtClock.Text & " Startup:" & vbCrLf
@@ -529,7 +527,6 @@ Partial Public Class formMain
             this_note = Mid(line, 30)
         Else
 
-            user_error = "User file "
             user_error = user_tuning_file & " "
             ' User tuning lines have the same layout without the memory field:
             ' FFFFFFFFF,MMM,HH:MM,HH:MM,note.

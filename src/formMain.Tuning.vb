@@ -239,13 +239,12 @@ Partial Public Class formMain
 
     Private Function Validate_Frequency(ByVal freq As String) As String
 
-        Dim start_pos As Integer = 1
         Dim x As Integer
         Dim y As Integer
 
         y = Len(freq)
 
-        For x = start_pos To y Step 1
+        For x = 1 To y
 
             ' One character outside valid_freq_digits blanks the whole entry rather than dropping
             ' just that character.
@@ -621,13 +620,12 @@ Partial Public Class formMain
 
     Private Function Memory_Limit(ByVal mem As String) As String
 
-        Dim start_pos As Integer = 1
         Dim x As Integer
         Dim y As Integer
 
         y = Len(mem)
 
-        For x = start_pos To y Step 1
+        For x = 1 To y
 
             If InStr(valid_mem_digits, Mid(mem, x, 1)) = 0 Then
                 mem = ""
