@@ -545,16 +545,16 @@ Partial Public Class formMain
     Private Sub MemFreqMatch(ByVal frequency As String)
 
         Dim difference As Double
-        Dim blown_away As Double
+        Dim abs_difference As Double
         Dim best_diff As Double
         Dim freq As Integer
-        Dim best_freq As Double
+        Dim best_signed_diff As Double
         Dim memory_index As Integer
         Dim mi As Integer               ' memory index based
 
         WriteLog("=> MemoryFreqMatch(" & frequency & ")")
 
-        best_freq = 30000.0
+        best_signed_diff = 30000.0
         best_diff = 30000.0
 
         memory_index = 0
@@ -562,17 +562,17 @@ Partial Public Class formMain
 
             ' An empty slot reads as 0, so its gap equals the frequency itself.
             difference = Val(frequency) - Val(Mid(memory(mi), 8, 9))
-            blown_away = System.Math.Abs(difference)
+            abs_difference = System.Math.Abs(difference)
             If Mid(memory(mi), 8, 9) = frequency Then
                 difference = 0.0
-                blown_away = 0.0
+                abs_difference = 0.0
             End If
 
             ' The strict comparison keeps the lowest slot on ties. A gap of 30000 or more never
             ' beats the start value, leaving memory_index at 0.
-            If blown_away < best_diff Then
-                best_freq = difference
-                best_diff = blown_away
+            If abs_difference < best_diff Then
+                best_signed_diff = difference
+                best_diff = abs_difference
                 memory_index = mi
             End If
         Next mi
@@ -580,18 +580,18 @@ Partial Public Class formMain
         ' display the difference in frequency (0 < mem <= 10 Hz)
         Me.MemFreqHigh.Value = 0
         Me.MemFreqLow.Value = 0
-        ' best_freq is the signed gap, frequency minus memory, so a tuned frequency above the slot
-        ' drives the high bar. For example, 7010 against a slot at 7004 gives 6 on MemFreqHigh.
-        If best_freq > 0 And best_freq <= 10 Then
+        ' best_signed_diff is the signed gap, frequency minus memory, so a tuned frequency above the
+        ' slot drives the high bar. For example, 7010 against a slot at 7004 gives 6 on MemFreqHigh.
+        If best_signed_diff > 0 And best_signed_diff <= 10 Then
             ' Assigning the Double to an Integer rounds to the nearest whole number, so a gap of
             ' 2.6 shows as 3.
-            freq = best_freq
+            freq = best_signed_diff
             Me.MemFreqHigh.Value = freq
             Me.MemFreqLow.Value = 0
         End If
 
-        If best_freq < 0 And best_freq >= -10 Then
-            freq = best_freq
+        If best_signed_diff < 0 And best_signed_diff >= -10 Then
+            freq = best_signed_diff
             Me.MemFreqLow.Value = 0 - freq
             Me.MemFreqHigh.Value = 0
         End If

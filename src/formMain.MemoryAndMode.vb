@@ -236,8 +236,8 @@ Partial Public Class formMain
     ''' </summary>
     Private Sub Read_Ini_Data()
         WriteLog("=> Read_Ini_Data()")
-        Dim A As String
-        Dim B As String
+        Dim ini_line As String
+        Dim c As String
         Dim k As Integer
         Dim ini_data As String
 
@@ -249,104 +249,104 @@ Partial Public Class formMain
         If My.Computer.FileSystem.FileExists(ini_file) Then
             ini_data = My.Computer.FileSystem.ReadAllText(ini_file)
             maxk = Len(ini_data)
-            A = ""
+            ini_line = ""
             For k = 1 To maxk
-                B = Mid(ini_data, k, 1)
+                c = Mid(ini_data, k, 1)
                 ' Only characters in valid_chars, plus CR and LF, are kept; anything else is
                 ' silently dropped, so a semicolon or Chr(3) ends an entry only when valid_chars
                 ' contains it.
-                If InStr(valid_data, B) > 0 Then
-                    If B = ";" Or B = vbCr Or _
-                       B = vbLf Or B = Chr(3) Then
-                        A = LTrim(A)
-                        If Mid(A, 1, 13) = "ini_log_flag=" Then
-                            If String.Compare(Mid(A, 14), "True", True) = 0 Then
+                If InStr(valid_data, c) > 0 Then
+                    If c = ";" Or c = vbCr Or _
+                       c = vbLf Or c = Chr(3) Then
+                        ini_line = LTrim(ini_line)
+                        If Mid(ini_line, 1, 13) = "ini_log_flag=" Then
+                            If String.Compare(Mid(ini_line, 14), "True", True) = 0 Then
                                 log_data_flag = True
                                 WriteLog("Read_Ini_Data()")
                             End If
-                        ElseIf Mid(A, 1, 26) = "ini_serial_timeout_factor=" Then
+                        ElseIf Mid(ini_line, 1, 26) = "ini_serial_timeout_factor=" Then
                             ' CInt raises an exception on a non-numeric value, whereas the Val
                             ' calls below give 0 for the same input.
-                            serial_timeout_factor = CInt(Mid(A, 27))
-                        ElseIf InStr(valid_comment_chars, Mid(A, 1, 1)) > 0 Then
+                            serial_timeout_factor = CInt(Mid(ini_line, 27))
+                        ElseIf InStr(valid_comment_chars, Mid(ini_line, 1, 1)) > 0 Then
                             GoTo reject_line
-                        ElseIf Mid(A, 1, 9) = "ini_freq=" Then
+                        ElseIf Mid(ini_line, 1, 9) = "ini_freq=" Then
                             ' Each Mid start is the prefix length plus one; "ini_freq=7100" gives
                             ' "7100".
-                            set_freq = Mid(A, 10)
-                            cur_freq = Mid(A, 10)
-                            prev_freq = Mid(A, 10)
-                        ElseIf Mid(A, 1, 9) = "ini_mode=" Then
-                            set_mode = Mid(A, 10)
-                        ElseIf Mid(A, 1, 9) = "ini_port=" Then
-                            ini_port = Mid(A, 10)
-                        ElseIf Mid(A, 1, 9) = "ini_stps=" Then
-                            freq_step_small = Mid(A, 10)
-                        ElseIf Mid(A, 1, 9) = "ini_stpl=" Then
-                            freq_step_large = Mid(A, 10)
-                        ElseIf Mid(A, 1, 20) = "ini_main_form_pos_x=" Then
-                            main_form_pos_x = Val(Mid(A, 21))
-                        ElseIf Mid(A, 1, 20) = "ini_main_form_pos_y=" Then
-                            main_form_pos_y = Val(Mid(A, 21))
-                        ElseIf Mid(A, 1, 20) = "ini_user_list_pos_x=" Then
-                            user_list_pos_x = Val(Mid(A, 21))
-                        ElseIf Mid(A, 1, 20) = "ini_user_list_pos_y=" Then
-                            user_list_pos_y = Val(Mid(A, 21))
-                        ElseIf Mid(A, 1, 20) = "ini_user_list_width=" Then
-                            user_list_width = Val(Mid(A, 21))
-                        ElseIf Mid(A, 1, 21) = "ini_user_list_height=" Then
-                            user_list_height = Val(Mid(A, 22))
-                        ElseIf Mid(A, 1, 25) = "ini_user_list_last_index=" Then
-                            user_list_last_index = Val(Mid(A, 26))
-                        ElseIf Mid(A, 1, 28) = "ini_user_list_last_filename=" Then
-                            user_list_last_filename = Mid(A, 29)
+                            set_freq = Mid(ini_line, 10)
+                            cur_freq = Mid(ini_line, 10)
+                            prev_freq = Mid(ini_line, 10)
+                        ElseIf Mid(ini_line, 1, 9) = "ini_mode=" Then
+                            set_mode = Mid(ini_line, 10)
+                        ElseIf Mid(ini_line, 1, 9) = "ini_port=" Then
+                            ini_port = Mid(ini_line, 10)
+                        ElseIf Mid(ini_line, 1, 9) = "ini_stps=" Then
+                            freq_step_small = Mid(ini_line, 10)
+                        ElseIf Mid(ini_line, 1, 9) = "ini_stpl=" Then
+                            freq_step_large = Mid(ini_line, 10)
+                        ElseIf Mid(ini_line, 1, 20) = "ini_main_form_pos_x=" Then
+                            main_form_pos_x = Val(Mid(ini_line, 21))
+                        ElseIf Mid(ini_line, 1, 20) = "ini_main_form_pos_y=" Then
+                            main_form_pos_y = Val(Mid(ini_line, 21))
+                        ElseIf Mid(ini_line, 1, 20) = "ini_user_list_pos_x=" Then
+                            user_list_pos_x = Val(Mid(ini_line, 21))
+                        ElseIf Mid(ini_line, 1, 20) = "ini_user_list_pos_y=" Then
+                            user_list_pos_y = Val(Mid(ini_line, 21))
+                        ElseIf Mid(ini_line, 1, 20) = "ini_user_list_width=" Then
+                            user_list_width = Val(Mid(ini_line, 21))
+                        ElseIf Mid(ini_line, 1, 21) = "ini_user_list_height=" Then
+                            user_list_height = Val(Mid(ini_line, 22))
+                        ElseIf Mid(ini_line, 1, 25) = "ini_user_list_last_index=" Then
+                            user_list_last_index = Val(Mid(ini_line, 26))
+                        ElseIf Mid(ini_line, 1, 28) = "ini_user_list_last_filename=" Then
+                            user_list_last_filename = Mid(ini_line, 29)
                             user_list_last_filename.Trim()
-                        ElseIf Mid(A, 1, 22) = "ini_memory_list_pos_x=" Then
-                            memory_list_pos_x = Val(Mid(A, 23))
-                        ElseIf Mid(A, 1, 22) = "ini_memory_list_pos_y=" Then
-                            memory_list_pos_y = Val(Mid(A, 23))
-                        ElseIf Mid(A, 1, 22) = "ini_memory_list_width=" Then
-                            memory_list_width = Val(Mid(A, 23))
-                        ElseIf Mid(A, 1, 23) = "ini_memory_list_height=" Then
-                            memory_list_height = Val(Mid(A, 24))
-                        ElseIf Mid(A, 1, 27) = "ini_memory_list_last_index=" Then
-                            memory_list_last_index = Val(Mid(A, 28))
-                        ElseIf Mid(A, 1, 21) = "ini_timed_list_pos_x=" Then
-                            user_timed_list_pos_x = Val(Mid(A, 22))
-                        ElseIf Mid(A, 1, 21) = "ini_timed_list_pos_y=" Then
-                            user_timed_list_pos_y = Val(Mid(A, 22))
-                        ElseIf Mid(A, 1, 26) = "ini_user_timed_list_width=" Then
-                            user_timed_list_width = Val(Mid(A, 27))
-                        ElseIf Mid(A, 1, 27) = "ini_user_timed_list_height=" Then
-                            user_timed_list_height = Val(Mid(A, 28))
-                        ElseIf Mid(A, 1, 12) = "ini_scan_f1=" Then
-                            Me.txtScanF1.Text = Mid(A, 13)
-                            scan_F1 = Mid(A, 13)
-                        ElseIf Mid(A, 1, 12) = "ini_scan_f2=" Then
-                            Me.txtScanF2.Text = Mid(A, 13)
-                            scan_F2 = Mid(A, 13)
-                        ElseIf Mid(A, 1, 16) = "ini_scan_f_step=" Then
-                            Me.cbScanFStep.Text = Mid(A, 17)
-                        ElseIf Mid(A, 1, 16) = "ini_scan_fdelay=" Then
-                            Me.cbScanFDelay.Text = Mid(A, 17)
-                        ElseIf Mid(A, 1, 19) = "ini_freq_scan_loop=" Then
+                        ElseIf Mid(ini_line, 1, 22) = "ini_memory_list_pos_x=" Then
+                            memory_list_pos_x = Val(Mid(ini_line, 23))
+                        ElseIf Mid(ini_line, 1, 22) = "ini_memory_list_pos_y=" Then
+                            memory_list_pos_y = Val(Mid(ini_line, 23))
+                        ElseIf Mid(ini_line, 1, 22) = "ini_memory_list_width=" Then
+                            memory_list_width = Val(Mid(ini_line, 23))
+                        ElseIf Mid(ini_line, 1, 23) = "ini_memory_list_height=" Then
+                            memory_list_height = Val(Mid(ini_line, 24))
+                        ElseIf Mid(ini_line, 1, 27) = "ini_memory_list_last_index=" Then
+                            memory_list_last_index = Val(Mid(ini_line, 28))
+                        ElseIf Mid(ini_line, 1, 21) = "ini_timed_list_pos_x=" Then
+                            user_timed_list_pos_x = Val(Mid(ini_line, 22))
+                        ElseIf Mid(ini_line, 1, 21) = "ini_timed_list_pos_y=" Then
+                            user_timed_list_pos_y = Val(Mid(ini_line, 22))
+                        ElseIf Mid(ini_line, 1, 26) = "ini_user_timed_list_width=" Then
+                            user_timed_list_width = Val(Mid(ini_line, 27))
+                        ElseIf Mid(ini_line, 1, 27) = "ini_user_timed_list_height=" Then
+                            user_timed_list_height = Val(Mid(ini_line, 28))
+                        ElseIf Mid(ini_line, 1, 12) = "ini_scan_f1=" Then
+                            Me.txtScanF1.Text = Mid(ini_line, 13)
+                            scan_F1 = Mid(ini_line, 13)
+                        ElseIf Mid(ini_line, 1, 12) = "ini_scan_f2=" Then
+                            Me.txtScanF2.Text = Mid(ini_line, 13)
+                            scan_F2 = Mid(ini_line, 13)
+                        ElseIf Mid(ini_line, 1, 16) = "ini_scan_f_step=" Then
+                            Me.cbScanFStep.Text = Mid(ini_line, 17)
+                        ElseIf Mid(ini_line, 1, 16) = "ini_scan_fdelay=" Then
+                            Me.cbScanFDelay.Text = Mid(ini_line, 17)
+                        ElseIf Mid(ini_line, 1, 19) = "ini_freq_scan_loop=" Then
                             ' The loop flags are only ever set True here, so "False" or a missing
                             ' entry leaves the current state.
-                            If String.Compare(Mid(A, 20), "True", True) = 0 Then
+                            If String.Compare(Mid(ini_line, 20), "True", True) = 0 Then
                                 freq_scan_loop = True
                                 CheckBoxFreqScanLoop.Checked = True
                                 CheckBoxFreqScanLoop.CheckState = CheckState.Checked
                             End If
-                        ElseIf Mid(A, 1, 12) = "ini_scan_m1=" Then
-                            Me.txtScanM1.Text = Mid(A, 13)
-                            scan_M1 = Mid(A, 13)
-                        ElseIf Mid(A, 1, 12) = "ini_scan_m2=" Then
-                            Me.txtScanM2.Text = Mid(A, 13)
-                            scan_M2 = Mid(A, 13)
-                        ElseIf Mid(A, 1, 16) = "ini_scan_mdelay=" Then
-                            cbScanMDelay.Text = Mid(A, 17)
-                        ElseIf Mid(A, 1, 18) = "ini_mem_scan_loop=" Then
-                            If String.Compare(Mid(A, 19), "True", True) = 0 Then
+                        ElseIf Mid(ini_line, 1, 12) = "ini_scan_m1=" Then
+                            Me.txtScanM1.Text = Mid(ini_line, 13)
+                            scan_M1 = Mid(ini_line, 13)
+                        ElseIf Mid(ini_line, 1, 12) = "ini_scan_m2=" Then
+                            Me.txtScanM2.Text = Mid(ini_line, 13)
+                            scan_M2 = Mid(ini_line, 13)
+                        ElseIf Mid(ini_line, 1, 16) = "ini_scan_mdelay=" Then
+                            cbScanMDelay.Text = Mid(ini_line, 17)
+                        ElseIf Mid(ini_line, 1, 18) = "ini_mem_scan_loop=" Then
+                            If String.Compare(Mid(ini_line, 19), "True", True) = 0 Then
                                 mem_scan_loop = True
                                 CheckBoxMemScanLoop.Checked = True
                                 CheckBoxMemScanLoop.CheckState = CheckState.Checked
@@ -354,11 +354,11 @@ Partial Public Class formMain
                         End If
 ' Text after the last terminator is never parsed, so a final entry with no trailing newline or
 ' semicolon is ignored.
-reject_line:            A = ""
-                    ElseIf B = " " Then
-                        B = ""  'remove spcs from a
+reject_line:            ini_line = ""
+                    ElseIf c = " " Then
+                        c = ""  'remove spcs from ini_line
                     Else
-                        A = A & B
+                        ini_line = ini_line & c
                     End If
                 End If
             Next k

@@ -174,7 +174,7 @@ Partial Public Class formMain
     ' ----------------------------------------------------------------------------------
     ' User selected LSB Clicked
     ' ----------------------------------------------------------------------------------
-    Private Sub rbLSB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbLSB.Click
+    Private Sub rbLSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbLSB.Click
         ' Handled on Click rather than CheckedChanged, so setting Checked from code does not send
         ' a mode command.
         txtMode.Text = LSB
@@ -184,7 +184,7 @@ Partial Public Class formMain
     ' ----------------------------------------------------------------------------------
     ' User selected USB Clicked
     ' ----------------------------------------------------------------------------------
-    Private Sub rbUSB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbUSB.Click
+    Private Sub rbUSB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbUSB.Click
         txtMode.Text = USB
         Mode("USB")
     End Sub
@@ -192,7 +192,7 @@ Partial Public Class formMain
     ' ----------------------------------------------------------------------------------
     ' User selected AMW Clicked
     ' ----------------------------------------------------------------------------------
-    Private Sub rbAMW_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAMW.Click
+    Private Sub rbAMW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAMW.Click
         txtMode.Text = AMW
         ' Mode turns AMW into the "MOD AM" command, while set_mode keeps AMW.
         Mode("AMW")

@@ -7,35 +7,35 @@ Partial Public Class formMain
     ''' This is bound to Click rather than CheckedChanged, so clicking an already checked mode runs
     ''' Mode again.
     ''' </summary>
-    Private Sub rbAMN_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAMN.Click
+    Private Sub rbAMN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbAMN.Click
 
         txtMode.Text = AMN
         Call Mode("AMN")
 
     End Sub
 
-    Private Sub rbASD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASD.Click
+    Private Sub rbASD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASD.Click
 
         txtMode.Text = ASD
         Call Mode("ASD")
 
     End Sub
 
-    Private Sub rbASF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASF.Click
+    Private Sub rbASF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASF.Click
 
         txtMode.Text = ASF
         Call Mode("ASF")
 
     End Sub
 
-    Private Sub rbASL_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASL.Click
+    Private Sub rbASL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASL.Click
 
         txtMode.Text = ASL
         Call Mode("ASL")
 
     End Sub
 
-    Private Sub rbASU_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASU.Click
+    Private Sub rbASU_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbASU.Click
 
         txtMode.Text = ASU
         Call Mode("ASU")
