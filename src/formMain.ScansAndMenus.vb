@@ -266,13 +266,12 @@ Partial Public Class formMain
             ' Start is disabled before looping because DoEvents lets clicks through, and a second
             ' Start would nest another scan inside this one.
             butFreqScanStart.Enabled = False
+            scan_pause = False
+            scan_stop = False
+            scan_running = True
+            txtTuningMode.Text = "Frequency Scan-Running"
             Do
                 set_freq = Val(scan_F1)
-                scan_pause = False
-                scan_stop = False
-                scan_running = True
-                butFreqScanStart.Enabled = False
-                txtTuningMode.Text = "Frequency Scan-Running"
                 Do Until Val(set_freq) > Val(scan_F2)
                     ' Exit Sub skips the closing Stop click below, so the handler that set
                     ' scan_stop is responsible for resetting the buttons.
@@ -370,9 +369,9 @@ Partial Public Class formMain
             ' Start is disabled for the same reason as in the frequency scan: DoEvents inside the
             ' loop would otherwise allow a nested scan.
             butMemScanStart.Enabled = False
+            txtTuningMode.Text = "Memory Scan-Running"
             Do
                 set_mem = CInt(Val(scan_M1))
-                txtTuningMode.Text = "Memory Scan-Running"
                 Dim s As Integer = CInt(Val(scan_M1))
                 e_mem = CInt(Val(scan_M2))
                 For mem_index = s To e_mem

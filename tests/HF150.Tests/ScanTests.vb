@@ -42,6 +42,19 @@ Public Class ScanTests
            End Sub)
         PauseContinueStop("Frequency", "FRQ 07000.000", Function(f) f.butFreqScanStart, Function(f) f.butFreqScanPause, Function(f) f.butFreqScanStop)
         Assert.Equal({"FRQ 07000.000", "FRQ 07001.000", "FRQ 07000.000"}, Sent().Skip(2).Take(3))
+        ' A Stop clicked while the last frequency of a looping pass is tuned ends the scan too.
+        UI(Sub(f) f.cbScanFDelay.Text = "1000")
+        Dim last As Integer = Count("FRQ 07001.000")
+        Post(Sub(f) f.butFreqScanStart.PerformClick())
+        WaitFor(Function() Count("FRQ 07001.000") > last)
+        UI(Sub(f) f.butFreqScanStop.PerformClick())
+        Dim stopped As Integer = Sent().Count
+        Threading.Thread.Sleep(2500)
+        Assert.Equal(stopped, Sent().Count)
+        Assert.Equal("Frequency Scan-Stopped", UI(Function(f) f.txtTuningMode.Text))
+        Post(Sub(f) f.butFreqScanStart.PerformClick())
+        WaitFor(Function() Sent().Count > stopped)
+        UI(Sub(f) f.butFreqScanStop.PerformClick())
         Post(Sub(f)
                  f.txtScanF2.Text = "7000"
                  f.butFreqScanStart.PerformClick()
